@@ -6,6 +6,9 @@ Partial Class Form2
     ''' assigned here; assigning a new instance moves the handlers to it, and Nothing detaches them.
     ''' </summary>
     Public WithEvents acDLL As acAPI.API
+    Private Sub Form2_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
+        acDLL = New acAPI.API
+    End Sub
     Private Sub acDLL_AccessEvent(ByVal AccessRec As acAPI.AccessEventRecord) Handles acDLL.AccessEvent
 
         Dim txt As String = AccessRec.EventDate & " "
@@ -115,6 +118,8 @@ Partial Class Form2
             SendText(Text, Color.DarkRed)
         End If
     End Sub
+
+    Delegate Sub SetTextCallback(ByVal s As String, ByVal acolor As Color)
 
     ''' <summary>
     ''' Can be called from any thread; off the UI thread it re-enters itself through Invoke.
