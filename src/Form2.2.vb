@@ -9,6 +9,9 @@ Partial Class Form2
     Private Sub Form2_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
         acDLL = New acAPI.API
     End Sub
+    Private Sub Button1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button1.Click
+        RichTextBox1.Clear()
+    End Sub
     Private Sub acDLL_AccessEvent(ByVal AccessRec As acAPI.AccessEventRecord) Handles acDLL.AccessEvent
 
         Dim txt As String = AccessRec.EventDate & " "
@@ -53,7 +56,7 @@ Partial Class Form2
         If AccessRec.Denied_InhibitedCardholder = True Then txt = txt & " - Inhibited Cardholder"
         If AccessRec.Denied_ReaderNotAllowed = True Then txt = txt & " - Reader Not allowed"
         If AccessRec.Denied_SiteCode = True Then txt = txt & " - Site Code"
-        If AccessRec.Denied_Time = True Then txt = txt & " - Access Group"
+        If AccessRec.Denied_Time = True Then txt = txt & " - Time"
         If AccessRec.Denied_WrongFinger = True Then txt = txt & " - Wrong Finger "
         If AccessRec.Denied_WrongKeypadCode = True Then txt = txt & " - Wrong Keypad Code"
 
@@ -115,7 +118,7 @@ Partial Class Form2
     Private Sub acDLL_ExceptionHappen(ByVal FunctionName As String, ByVal ex As Exception) Handles acDLL.ExceptionHappen
         ' Exceptions are shown only under the same checkbox as undocumented commands.
         If DisplayUnDocumented.Checked Then
-            SendText(Text, Color.DarkRed)
+            SendText(FunctionName & " - " & ex.Message, Color.DarkRed)
         End If
     End Sub
 
