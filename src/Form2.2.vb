@@ -137,8 +137,10 @@ Partial Class Form2
         Else
             ' This puts the new text in front, so SendText entries read newest first, while the
             ' event handlers add theirs at the end.
-            RichTextBox1.Text = s & vbNewLine & RichTextBox1.Text
+            RichTextBox1.Select(0, 0)
             RichTextBox1.SelectionColor = acolor
+            RichTextBox1.SelectedText = s & vbNewLine
+            RichTextBox1.Select(RichTextBox1.TextLength, 0)
         End If
     End Sub
 End Class

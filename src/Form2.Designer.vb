@@ -1631,7 +1631,7 @@ Partial Class Form2
         'dtpToDate
         '
         Me.dtpToDate.Checked = False
-        Me.dtpToDate.CustomFormat = "dd/MM/yyyy hh:mm"
+        Me.dtpToDate.CustomFormat = "dd/MM/yyyy HH:mm"
         Me.dtpToDate.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.dtpToDate.Location = New System.Drawing.Point(484, 105)
         Me.dtpToDate.MaxDate = New Date(3000, 12, 31, 0, 0, 0, 0)
@@ -1653,7 +1653,7 @@ Partial Class Form2
         '
         'dtpFromDate
         '
-        Me.dtpFromDate.CustomFormat = "dd/MM/yyyy hh:mm"
+        Me.dtpFromDate.CustomFormat = "dd/MM/yyyy HH:mm"
         Me.dtpFromDate.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.dtpFromDate.Location = New System.Drawing.Point(484, 67)
         Me.dtpFromDate.MaxDate = New Date(3000, 12, 31, 0, 0, 0, 0)

@@ -59,6 +59,8 @@ Public Class Form2Tests
                 Next
             End While
             Assert.Equal(20, images)
+            CType(fresh.Controls.Find("TabControl1", True)(0), TabControl).SelectedIndex = 2
+            Assert.Equal("31/12/2009 23:59", fresh.Controls.Find("dtpToDate", True)(0).Text)
         End Using
     End Sub
 
